@@ -1,0 +1,57 @@
+Partial Class frmHello
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents lblHello As System.Windows.Forms.Label
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.lblHello = New System.Windows.Forms.Label
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(64, 64)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(64, 20)
+        Me.btnClose.TabIndex = 3
+        Me.btnClose.Text = "Close"
+        '
+        'lblHello
+        '
+        Me.lblHello.AutoSize = True
+        Me.lblHello.Location = New System.Drawing.Point(27, 24)
+        Me.lblHello.Name = "lblHello"
+        Me.lblHello.Size = New System.Drawing.Size(139, 13)
+        Me.lblHello.TabIndex = 2
+        Me.lblHello.Text = "Hello World!  Version 2.0.0"
+        '
+        'frmHello
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(192, 101)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnClose, Me.lblHello})
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmHello"
+        Me.Text = "Hello World V 2.0.0"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
