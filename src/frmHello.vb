@@ -1,3 +1,5 @@
+Option Strict On
+Option Explicit On 
 Public Class frmHello
     Inherits System.Windows.Forms.Form
 
@@ -17,6 +19,7 @@ Public Class frmHello
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        ' Closing this form ends the Application.Run loop in Main, exiting the program.
         Me.Close()
     End Sub
 End Class
